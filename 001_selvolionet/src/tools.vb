@@ -23,6 +23,12 @@ Public Class tools
         Aenderungsanfrage = 11
         Systeminformation_Ausrufezeichen = 15
         Systeminformation_Kritisch = 20
+        ' The names that the other parts call.
+        Dialog = Systeminformation
+        Exklamation = Systeminformation_Ausrufezeichen
+        Achtung = Systeminformation_Kritisch
+        YesNo = Sicherheitsnachfrage_Ja_Nein
+        Frage = Loeschanfrage
     End Enum
 
     Public ErrorControlsCollection As Collection

@@ -59,20 +59,20 @@ Public Class zalranexTools
     Public Shared Function CheckTextbox(ByVal control As TextBox) As Boolean
         CheckTextbox = True
         If control.TextLength = 0 Then
-            If module_main.ErrorControlsCollection Is Nothing Then module_main.ErrorControlsCollection = New Collection
+            If main.ErrorControlsCollection Is Nothing Then main.ErrorControlsCollection = New Collection
             control.BackColor = Color.Orange
-            module_main.ErrorControlsCollection.Add(control)
+            main.ErrorControlsCollection.Add(control)
             control.BackColor = Color.Orange
             Return False
         End If
     End Function
 
     Public Shared Sub ResetControlErrors()
-        If module_main.ErrorControlsCollection Is Nothing Then Exit Sub
-        For Each item As Object In module_main.ErrorControlsCollection
+        If main.ErrorControlsCollection Is Nothing Then Exit Sub
+        For Each item As Object In main.ErrorControlsCollection
             item.BackColor = Color.FromKnownColor(KnownColor.Window)
         Next
-        module_main.ErrorControlsCollection = Nothing
+        main.ErrorControlsCollection = Nothing
     End Sub
 
 

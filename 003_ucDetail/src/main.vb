@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Data.OleDb
 Imports System.Data
 
-Module module_main
+Public Module main
     'DBA declarations
     Public ErrorControlsCollection As Collection
     Declare Function WNetGetConnection Lib "mpr.dll" Alias "WNetGetConnectionA" (ByVal lpszLocalName As String, ByVal lpszRemoteName As String, ByRef cbRemoteName As Integer) As Integer
@@ -200,4 +200,41 @@ Module module_main
 
 
     End Sub
+
+    ''' <summary>
+    ''' The program's default look of a data grid: bold column headers and alternating row colours.
+    ''' </summary>
+    Public Sub SetDGVDefaultsCellStyle(ByVal dgv As DataGridView)
+        dgv.ColumnHeadersDefaultCellStyle.Font = New Font(dgv.Font, FontStyle.Bold)
+        dgv.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(235, 242, 250)
+    End Sub
+
+    ''' <summary>
+    ''' The connection string that Office (OLE DB) uses for the same SQL Server database, with that user and password.
+    ''' </summary>
+    Public Function CreateOfficeConnection(ByVal ConnectionString As String, ByVal UserID As String, ByVal Password As String) As String
+        Dim sqlBuilder As New SqlConnectionStringBuilder(ConnectionString)
+        Dim officeBuilder As New OleDbConnectionStringBuilder With {.Provider = "SQLOLEDB.1", .DataSource = sqlBuilder.DataSource}
+        officeBuilder.Item("Initial Catalog") = sqlBuilder.InitialCatalog
+        officeBuilder.Item("User ID") = UserID
+        officeBuilder.Item("Password") = Password
+        Return officeBuilder.ConnectionString
+    End Function
+
+    ''' <summary>
+    ''' True when the form may close. With unsaved changes the change question decides: Yes closes
+    ''' and sets SaveData, No closes without saving, Cancel keeps the form open.
+    ''' </summary>
+    Public Function CloseForm(ByVal IsDirty As Boolean, ByRef SaveData As Boolean) As Boolean
+        SaveData = False
+        If Not IsDirty Then Return True
+        Select Case zalranexTools.msg(zalranexTools.DialogArt.Aenderungsanfrage)
+            Case MsgBoxResult.Yes
+                SaveData = True
+                Return True
+            Case MsgBoxResult.No
+                Return True
+        End Select
+        Return False
+    End Function
 End Module
