@@ -13,7 +13,7 @@ namespace SCANNERLib
     [ComSourceInterfaces("SCANNERLib._DScannerEvents\0\0")]
     [TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FLicensed | TypeLibTypeFlags.FControl)]
     [ClassInterface(ClassInterfaceType.None)]
-    public class ScannerClass : _DScanner, Scanner, _DScannerEvents_Event
+    public partial class ScannerClass : _DScanner, Scanner, _DScannerEvents_Event
     {
         /// <summary>
         /// Every member is an extern stub dispatched by the runtime to the COM object. The DispId
