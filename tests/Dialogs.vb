@@ -43,8 +43,16 @@ Public Module Dialogs
     ''' <summary>Answers a message box, or any dialog, with the button of that result.</summary>
     Public Function Click(ByVal result As DialogResult) As Action(Of Form)
         Return Sub(f)
+                   ' A message box's buttons call its handler of that name (YesClick, NoClick, ...).
+                   Dim handler = f.GetType.GetMethod(result.ToString & "Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase)
                    Dim button = AllControls(f).OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = result)
-                   If button IsNot Nothing Then button.PerformClick() Else f.DialogResult = result
+                   If handler IsNot Nothing AndAlso MessageText(f) IsNot Nothing Then
+                       handler.Invoke(f, {Nothing, EventArgs.Empty})
+                   ElseIf button IsNot Nothing Then
+                       button.PerformClick()
+                   Else
+                       f.DialogResult = result
+                   End If
                End Sub
     End Function
 
@@ -61,10 +69,6 @@ Public Module Dialogs
             list.Add(c)
             list.AddRange(AllControls(c))
         Next
-        Dim buttons = TryCast(parent.GetType.GetField("buttons", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance), Reflection.FieldInfo)
-        If buttons IsNot Nothing AndAlso TypeOf buttons.GetValue(parent) Is Button() Then
-            list.AddRange(CType(buttons.GetValue(parent), Button()).Where(Function(b) b IsNot Nothing))
-        End If
         Return list
     End Function
 
