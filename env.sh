@@ -16,15 +16,18 @@ install_needs() {
 
 start_services() {
     if [ -z "${DISPLAY:-}" ] || [ "${1:-}" = "--own-display" ]; then
-        Xvfb :47 -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 &
-        echo $! > .run/xvfb.pid
-        export DISPLAY=:47
-        sleep 1
+        local fd_file
+        fd_file=$(mktemp)
+        Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$fd_file" >/dev/null 2>&1 &
+        XVFB_PID=$!
+        while [ ! -s "$fd_file" ]; do sleep 0.2; done
+        export DISPLAY=":$(cat "$fd_file")"
+        rm -f "$fd_file"
     fi
     if [ -x stubs/sqlserver/start.sh ]; then stubs/sqlserver/start.sh ${SAMPLE:-}; fi
 }
 
 stop_services() {
     if [ -x stubs/sqlserver/stop.sh ]; then stubs/sqlserver/stop.sh || true; fi
-    if [ -f .run/xvfb.pid ]; then kill "$(cat .run/xvfb.pid)" 2>/dev/null || true; rm -f .run/xvfb.pid; fi
+    if [ -n "${XVFB_PID:-}" ]; then kill "$XVFB_PID" 2>/dev/null || true; fi
 }
