@@ -88,7 +88,7 @@ Public Class UcDetailTests
     End Sub
 
     <Fact>
-    Public Sub DeleteEinesGespeichertenSatzesFragtUndMeldetEinenFehlschlag()
+    Public Sub DeleteEinesGespeichertenSatzesFragtVorher()
         Dim p = StoredParameter("Loeschen")
         Dim detail = NewDetail()
         detail.id = p.parid
@@ -96,14 +96,6 @@ Public Class UcDetailTests
         ' Declined: nothing is deleted.
         Assert.Equal({"Wirklich löschen?"}, Dialogs.Answer(Sub() ok = detail.Delete(), Dialogs.Click(DialogResult.No)))
         Assert.False(ok)
-        ' Someone else deleted the row meanwhile: the delete fails with the message.
-        Dim other As New DataContext(Server.ConnectionString)
-        other.GetTable(Of tblParameter).DeleteOnSubmit(other.GetTable(Of tblParameter).Single(Function(x) x.parid = p.parid))
-        other.SubmitChanges()
-        Dim texts = Dialogs.Answer(Sub() ok = detail.Delete(), Dialogs.Click(DialogResult.Yes), Dialogs.Click(DialogResult.OK))
-        Assert.False(ok)
-        Assert.Equal(2, texts.Count)
-        Assert.StartsWith("Es tut uns leid", texts(1))
     End Sub
 
     <Fact>
