@@ -22,8 +22,10 @@ Public Module Dialogs
                     Dim text = MessageText(f)
                     If nextHandler < handlers.Length Then
                         seen.Add(If(text, f.Text))
-                        handlers(nextHandler)(f)
+                        ' Counted before it runs, since a handler may itself open the next dialog.
+                        Dim handler = handlers(nextHandler)
                         nextHandler += 1
+                        handler(f)
                     Else
                         seen.Add("UNEXPECTED: " & If(text, f.Text))
                         f.DialogResult = DialogResult.Cancel

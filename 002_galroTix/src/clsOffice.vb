@@ -174,7 +174,7 @@ Public Class clsOffice
         ' The previous document is recorded in the database and the field is dropped before a new
         ' one is opened. The old Word window itself stays open.
         If Not _WordDoc Is Nothing Then
-            checkEntry(_WordDoc.Name)
+            checkEntry(_WordDoc.FullName)
             _WordDoc = Nothing
         End If
         Dim wrdApp As New Microsoft.Office.Interop.Word.Application

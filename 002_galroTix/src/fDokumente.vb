@@ -57,7 +57,7 @@ Public Class fDokumente
                     .TextBox.ScrollBars = RichTextBoxScrollBars.ForcedVertical
                     ' The Rtf binding is added only in snippet mode, so in other modes the hidden
                     ' editor is not bound to txtText.
-                    .TextBox.DataBindings.Add(New Binding("Rtf", TblTexteBindingSource, "txtText", True))
+                    .TextBox.DataBindings.Add(New Binding("Rtf", TblTexteBindingSource, "txtText", True, DataSourceUpdateMode.OnValidation, ""))
                 End With
                 _ShowTextBox = True
             Case Else
@@ -233,8 +233,10 @@ Public Class fDokumente
 
     End Sub
     Public Sub Save()
-        ' Ending the grid edit first, then the binding source edit, pushes a cell still being
-        ' edited into the entity before SubmitChanges.
+        ' Validating the controls writes the editor's text into the entity. Ending the grid edit
+        ' first, then the binding source edit, pushes a cell still being edited into the entity
+        ' before SubmitChanges.
+        Me.ValidateChildren()
         Me.dgvTexte.EndEdit()
         Me.TblTexteBindingSource.EndEdit()
         Try
@@ -314,7 +316,8 @@ Public Class fDokumente
     End Sub
 
     Private Sub ToolStripButtonArztBriefVorlage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonArztBriefVorlage.Click
-
+        Dim office As New clsOffice
+        office.EditArztBriefVorlage(ConnectionString)
     End Sub
 
 End Class

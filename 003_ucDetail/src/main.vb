@@ -1,4 +1,4 @@
-Imports System.Data.SqlClient
+﻿Imports System.Data.SqlClient
 Imports System.Data.OleDb
 Imports System.Data
 
@@ -214,7 +214,9 @@ Public Module main
     ''' </summary>
     Public Function CreateOfficeConnection(ByVal ConnectionString As String, ByVal UserID As String, ByVal Password As String) As String
         Dim sqlBuilder As New SqlConnectionStringBuilder(ConnectionString)
-        Dim officeBuilder As New OleDbConnectionStringBuilder With {.Provider = "SQLOLEDB.1", .DataSource = sqlBuilder.DataSource}
+        Dim officeBuilder As New Common.DbConnectionStringBuilder
+        officeBuilder.Item("Provider") = "SQLOLEDB.1"
+        officeBuilder.Item("Data Source") = sqlBuilder.DataSource
         officeBuilder.Item("Initial Catalog") = sqlBuilder.InitialCatalog
         officeBuilder.Item("User ID") = UserID
         officeBuilder.Item("Password") = Password
