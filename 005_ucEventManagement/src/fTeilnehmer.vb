@@ -383,6 +383,57 @@ Public Class fTeilnehmer
         End If
     End Sub
 
+    ''' <summary>
+    ''' The specialist services of the other events (held on or after dtpVeranstaltungenSeit when
+    ''' it is checked) who are not yet participants, as children of their event's node.
+    ''' </summary>
+    Private Sub FillFachdiensteByHistory()
+        Me.Cursor = Cursors.WaitCursor
+        _PersonCounter = 0
+        tvAngehoerige.Nodes.Clear()
+
+        Dim eid As Integer = _tblEvents.evtid
+
+        Dim teilnehmer = From z In _db.tblEventsPersons Where z.evp_evtid <> eid And z.tblfachdienste IsNot Nothing _
+                         Order By z.tblEvents.evtDate Descending, z.tblfachdienste.tblpersonen.perName1.Trim Select z
+
+        If dtpVeranstaltungenSeit.Checked Then
+            teilnehmer = From x In teilnehmer Where x.tblEvents.evtDate.Date >= dtpVeranstaltungenSeit.Value.Date
+        End If
+
+        If SucheTextBox.Text.Length > 0 Then
+            Dim ss() As String = SucheTextBox.Text.Split(CChar(";"))
+
+            Dim suchBeg As String = ss(0).Trim
+            If suchBeg.Length > 0 Then
+                teilnehmer = From x In teilnehmer Where (x.tblfachdienste.tblpersonen.perName1.Contains(suchBeg) Or x.tblfachdienste.tblpersonen.perName2.Contains(suchBeg))
+            End If
+            If ss.Count > 1 Then
+                Dim suchOrt As String = "" & ss(1).Trim
+                If (suchOrt.Length > 0) Then
+                    teilnehmer = From x In teilnehmer Where (x.tblfachdienste.tblpersonen.perort.Contains(suchOrt))
+                End If
+            End If
+        End If
+        For Each tn In teilnehmer
+            Try
+                Dim fd As tblfachdienste = tn.tblfachdienste
+                Dim fdi As Integer = fd.fdi_perid
+                Dim ok = From x In _eventsPersonen Where x.evp_perID = fdi
+                If ok.Count = 0 AndAlso fd.tblpersonen IsNot Nothing Then
+                    Dim evnode As TreeNode = tvAngehoerige.Nodes("evt_" & tn.evp_evtid)
+                    If evnode Is Nothing Then
+                        evnode = tvAngehoerige.Nodes.Add("evt_" & tn.evp_evtid, MakeNodeText(tn.tblEvents.evtText, ", ", tn.tblEvents.evtDate.ToShortDateString))
+                    End If
+                    MakeNode("fdi", fd.tblpersonen, evnode, , fd.fdiid)
+                End If
+            Catch ex As Exception
+
+            End Try
+        Next
+        Me.Cursor = Cursors.Default
+    End Sub
+
     Private Sub FillMitarbeiter()
         Me.Cursor = Cursors.WaitCursor
 
@@ -460,7 +511,7 @@ Public Class fTeilnehmer
         ' The first box picks patients or non-patients. The three-state second box only narrows
         ' patients: checked gives active, unchecked gives inactive, and indeterminate gives all.
         If ckPatientAktiv.Checked Then
-            Personen = From x In Personen Where x.tblPatienten IsNot Nothing
+            Personen = From x In Personen Where x.tblPatienten.Any
             Select Case ckPatientInAktiv.CheckState
                 Case CheckState.Checked 'aktive
                     Personen = From x In Personen Where x.tblPatienten.FirstOrDefault.pataktiv
@@ -470,7 +521,7 @@ Public Class fTeilnehmer
 
             End Select
         Else
-            Personen = From x In Personen Where x.tblPatienten Is Nothing
+            Personen = From x In Personen Where Not x.tblPatienten.Any
         End If
 
         If SucheTextBox.Text.Length > 0 Then
