@@ -12,9 +12,13 @@ Public Class EventManagementTests
     ''' quatanexConnectionString setting gets the stand-in's here, as the program's App.config gives it.
     ''' </summary>
     Public Sub New()
+        PointAtStandIn()
+        db = New EventManagementContextDataContext
+    End Sub
+
+    Friend Shared Sub PointAtStandIn()
         Dim settings = GetType(fTeilnehmer).Assembly.GetType("ucEventManagement.My.MySettings").GetProperty("Default").GetValue(Nothing)
         CType(settings, Configuration.ApplicationSettingsBase)("quatanexConnectionString") = Configuration.ConfigurationManager.ConnectionStrings("ucEventManagement.My.MySettings.quatanexConnectionString").ConnectionString
-        db = New EventManagementContextDataContext
     End Sub
 
     ''' <summary>A name no other test uses.</summary>

@@ -7,7 +7,7 @@ Public Class ParameterDetail
     Inherits uc_Detail.uc_detail
 
     Public ReadOnly txtName As New TextBox With {.Name = "txtName"}
-    Public Record As tblParameter
+    Public Record As Object
 
     Public Sub New()
         Controls.Add(txtName)
@@ -27,7 +27,7 @@ Public Class ParameterDetail
     End Sub
 
     Public Overrides Sub DeleteExisting()
-        db.GetTable(Of tblParameter).DeleteOnSubmit(Record)
+        db.GetTable(Record.GetType).DeleteOnSubmit(Record)
     End Sub
 End Class
 
@@ -88,7 +88,7 @@ Public Class UcDetailTests
     End Sub
 
     <Fact>
-    Public Sub DeleteEinesGespeichertenSatzesFragtVorher()
+    Public Sub DeleteEinesGespeichertenSatzesFragtUndMeldetEinenFehlschlag()
         Dim p = StoredParameter("Loeschen")
         Dim detail = NewDetail()
         detail.id = p.parid
@@ -96,6 +96,17 @@ Public Class UcDetailTests
         ' Declined: nothing is deleted.
         Assert.Equal({"Wirklich löschen?"}, Dialogs.Answer(Sub() ok = detail.Delete(), Dialogs.Click(DialogResult.No)))
         Assert.False(ok)
+        ' A row that another row still refers to: the delete fails with the message.
+        Dim other As New ucEventManagement.EventManagementContextDataContext(Server.ConnectionString)
+        Dim anrede As New ucEventManagement.tblanreden With {.anranrede = "Herr"}
+        other.tblpersonen.InsertOnSubmit(New ucEventManagement.tblpersonen With {.perName1 = "Verwendet", .perinsertdate = Now, .tblanreden = anrede,
+                                                                                 .tbllaender = New ucEventManagement.tbllaender With {.lndname = "Deutschland"}})
+        other.SubmitChanges()
+        detail.Record = detail.db.GetTable(Of ucEventManagement.tblanreden).Single(Function(a) a.anrid = anrede.anrid)
+        detail.SetID(anrede.anrid)
+        Dim texts = Dialogs.Answer(Sub() ok = detail.Delete(), Dialogs.Click(DialogResult.Yes), Dialogs.Click(DialogResult.OK))
+        Assert.False(ok)
+        Assert.StartsWith("Es tut uns leid", texts(1))
     End Sub
 
     <Fact>
