@@ -1,6 +1,6 @@
 # Shared by test.sh and start.sh: installs what the run needs, starts and stops the services.
 export MONO_IOMAP=all
-XUNIT="$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
+XUNIT="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 mkdir -p .run
 
 install_needs() {
