@@ -28,6 +28,6 @@ start_services() {
 }
 
 stop_services() {
-    if [ -x stubs/sqlserver/stop.sh ]; then stubs/sqlserver/stop.sh || true; fi
+    if [ -x stubs/sqlserver/stop.sh ]; then stubs/sqlserver/stop.sh --all || true; fi
     if [ -n "${XVFB_PID:-}" ]; then kill "$XVFB_PID" 2>/dev/null || true; fi
 }

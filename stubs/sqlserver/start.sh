@@ -8,7 +8,8 @@ here="$(cd "$(dirname "$0")" && pwd)"
 port="${SQLSTANDIN_PORT:-1433}"
 "$here/stop.sh"
 command -v pg_ctlcluster >/dev/null || { apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq postgresql >/dev/null; }
-pg_lsclusters -h | grep -q ' online' || pg_ctlcluster 15 main start
+# A cluster started here is stopped again by stop.sh --all.
+pg_lsclusters -h | grep -q ' online' || { pg_ctlcluster 15 main start && mkdir -p "$here/bin" && touch "$here/bin/postgresql-started"; }
 su postgres -c "psql -q -v ON_ERROR_STOP=1" <<'SQL'
 DO $$ BEGIN IF NOT EXISTS (SELECT FROM pg_roles WHERE rolname = 'quatanex') THEN CREATE ROLE quatanex LOGIN PASSWORD 'quatanex'; END IF; END $$;
 SQL
