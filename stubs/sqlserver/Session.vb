@@ -110,10 +110,6 @@ Friend Class Session
         _w.Write(CByte(s.Length)) : _w.Write(Encoding.Unicode.GetBytes(s))
     End Sub
 
-    Private Sub UsVarchar(s As String)
-        _w.Write(CUShort(s.Length)) : _w.Write(Encoding.Unicode.GetBytes(s))
-    End Sub
-
     Private Sub Token(tok As Byte, body As Byte())
         _w.Write(tok) : _w.Write(CUShort(body.Length)) : _w.Write(body)
     End Sub
