@@ -1,7 +1,11 @@
 ' Stand-in for the host program Microsoft Word (its interop Microsoft.Office.Interop.Word), with
 ' only the members that galroTix's clsOffice calls. A document's text is kept as plain text:
-' SaveAs2 writes it to a file and Open reads it back. Quitting Word raises Close on each of its
-' open documents. Instances lists the running Words, as the windows a user sees.
+' SaveAs2 writes it to a file and Open reads it back. Instances lists the running Words.
+' Setting Visible shows each open document in a plain window of the stand-in, where a user plays
+' Word's part: the title holds the document's name, a text box edits its text, a line names the
+' mail-merge data source, and "Speichern" saves it (through a SaveFileDialog while it has no file).
+' Closing the window closes the document: it leaves Documents and raises Close. Quit closes every
+' document of that Word the same way.
 Namespace Microsoft.Office.Interop.Word
 
     Public Enum WdMailMergeMainDocType
@@ -19,7 +23,7 @@ Namespace Microsoft.Office.Interop.Word
     Public Class Application
         Public Shared ReadOnly Instances As New List(Of Application)
 
-        Public Property Visible As Boolean
+        Private _visible As Boolean
         Public ReadOnly Property Documents As Documents
         Public ReadOnly Property Options As New Options
 
@@ -28,9 +32,24 @@ Namespace Microsoft.Office.Interop.Word
             Instances.Add(Me)
         End Sub
 
+        ''' <summary>True shows each open document that has no window yet in a window of its own.</summary>
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(ByVal value As Boolean)
+                _visible = value
+                If Not value Then Exit Property
+                For Each doc In Documents.Where(Function(d) d.Window Is Nothing).ToList
+                    doc.Window = New DocumentWindow(Me, doc)
+                    doc.Window.Show()
+                Next
+            End Set
+        End Property
+
         Public Sub Quit()
             For Each doc In Documents.ToList
-                doc.RaiseClose()
+                Documents.Close(doc)
             Next
             Instances.Remove(Me)
         End Sub
@@ -71,6 +90,13 @@ Namespace Microsoft.Office.Interop.Word
             Return doc
         End Function
 
+        ''' <summary>Closes a document as Word does: its window goes, it leaves Documents and raises Close.</summary>
+        Friend Sub Close(ByVal doc As Document)
+            If Not _docs.Remove(doc) Then Exit Sub
+            If doc.Window IsNot Nothing Then doc.Window.Close()
+            doc.RaiseClose()
+        End Sub
+
         Public ReadOnly Property Count As Integer
             Get
                 Return _docs.Count
@@ -99,6 +125,8 @@ Namespace Microsoft.Office.Interop.Word
         Public Property Text As String = ""
         Public ReadOnly Property FullName As String
         Public ReadOnly Property MailMerge As New MailMerge
+        ''' <summary>The window that shows the document, once its Word is visible.</summary>
+        Friend Window As Form
 
         Friend Sub New(ByVal FullName As String)
             Me.FullName = FullName
@@ -123,6 +151,50 @@ Namespace Microsoft.Office.Interop.Word
 
         Friend Sub RaiseClose()
             RaiseEvent Close()
+        End Sub
+    End Class
+
+    ''' <summary>The plain window of one document; closing it closes the document.</summary>
+    Friend Class DocumentWindow
+        Inherits Form
+        Private ReadOnly _app As Application
+        Private ReadOnly _doc As Document
+
+        Public Sub New(ByVal app As Application, ByVal doc As Document)
+            _app = app
+            _doc = doc
+            Text = doc.Name
+            Size = New Drawing.Size(640, 480)
+            Dim box As New TextBox With {.Multiline = True, .AcceptsReturn = True, .ScrollBars = ScrollBars.Vertical, .Dock = DockStyle.Fill, .Text = doc.Text}
+            AddHandler box.TextChanged, Sub() _doc.Text = box.Text
+            Controls.Add(box)
+            If doc.MailMerge.DataSourceName IsNot Nothing Then
+                Controls.Add(New Label With {.Text = "Datenquelle: " & doc.MailMerge.DataSourceName, .Dock = DockStyle.Top})
+            End If
+            Dim speichern As New Button With {.Text = "Speichern", .Dock = DockStyle.Bottom}
+            AddHandler speichern.Click, AddressOf Speichern_Click
+            Controls.Add(speichern)
+        End Sub
+
+        ''' <summary>Saves to the document's file, or, while it has none, to a file the user names.</summary>
+        Private Sub Speichern_Click(ByVal sender As Object, ByVal e As EventArgs)
+            If _doc.FullName <> _doc.Name Then
+                _doc.SaveAs2(_doc.FullName)
+                Exit Sub
+            End If
+            Using dlg As New SaveFileDialog With {.FileName = _doc.Name}
+                Dim folder = _app.Options.DefaultFilePath(WdDefaultFilePath.wdDocumentsPath)
+                If folder IsNot Nothing Then dlg.InitialDirectory = folder
+                If dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+                _doc.SaveAs2(dlg.FileName)
+            End Using
+            Text = _doc.Name
+        End Sub
+
+        Protected Overrides Sub OnFormClosed(ByVal e As FormClosedEventArgs)
+            MyBase.OnFormClosed(e)
+            _doc.Window = Nothing
+            _app.Documents.Close(_doc)
         End Sub
     End Class
 
