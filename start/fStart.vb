@@ -48,7 +48,7 @@ Public Class fStart
     End Function
 
     Private Sub tsbTeilnehmer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbTeilnehmer.Click
-        Dim f As New fTeilnehmer With {.tblEvents = SelectedEvent}
+        Dim f As New fTeilnehmer With {.tblEvents = SelectedEvent, .WindowState = FormWindowState.Maximized}
         f.ShowDialog()
     End Sub
 

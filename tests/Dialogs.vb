@@ -6,8 +6,8 @@ Public Module Dialogs
 
     ''' <summary>
     ''' Runs action; each modal dialog that it opens goes to the next handler in turn. A dialog
-    ''' beyond the handlers is cancelled and noted as unexpected. Returns the message boxes'
-    ''' texts and the other dialogs' titles, in the order they were shown.
+    ''' beyond the handlers is cancelled and fails the test. Returns the message boxes' texts and
+    ''' the other dialogs' titles, in the order they were shown.
     ''' </summary>
     Public Function Answer(ByVal action As Action, ByVal ParamArray handlers() As Action(Of Form)) As List(Of String)
         Dim seen As New List(Of String)
@@ -39,6 +39,7 @@ Public Module Dialogs
             timer.Stop()
             timer.Dispose()
         End Try
+        Assert.DoesNotContain(seen, Function(t) t.StartsWith("UNEXPECTED: "))
         Return seen
     End Function
 

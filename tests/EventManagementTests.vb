@@ -133,11 +133,12 @@ Public Class EventManagementTests
     End Function
 
     <Fact>
-    Public Sub FormZeigtDieTeilnehmerNachNamenGeordnet()
+    Public Sub FormZeigtDieVeranstaltungUndIhreTeilnehmerNachNamenGeordnet()
         Dim evt = NewEvent()
         AddParticipant(evt, NewPerson("Zander", , "Uwe"))
         AddParticipant(evt, NewPerson("Adler", , "Eva"))
         Dim f = Open(evt)
+        Assert.Equal(evt.evtText, Find(Of Label)(f, "lblTitel").Text)
         Assert.Equal({Name("Adler") & ", Eva", Name("Zander") & ", Uwe"}, Names(f))
         f.Dispose()
     End Sub

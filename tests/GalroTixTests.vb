@@ -177,7 +177,7 @@ Public Class GalroTixTests
         Dim brief = NewFile("Brief.docx", "Liebe Gäste")
         AddText(clsOffice.DocType.Veranstaltung, Key, "Brief " & Key, brief)
         Dim office = NewOffice(clsOffice.DocType.Veranstaltung)
-        office.SQL = "SELECT txtTitel FROM tblTexte WHERE txt_FremdID = " & Key
+        office.SQL = "SELECT txtTitel FROM tblTexte WHERE txtid = (SELECT MAX(txtid) FROM tblTexte)"
         Dim app = WordStartedBy(Sub() ShowDocuments(office, Sub(f) ClickLink(f, "Brief " & Key)))
         Dim doc = app.Documents(1)
         Assert.Equal(brief, doc.FullName)
@@ -268,7 +268,7 @@ Public Class GalroTixTests
             cmd.ExecuteNonQuery()
         End Using
         Dim office = NewOffice(clsOffice.DocType.Veranstaltung)
-        office.SQL = "SELECT evtText, evtDate, evtOrt FROM tblEvents WHERE evtText = 'Sommerfest " & Key & "'"
+        office.SQL = "SELECT evtText, evtDate, evtOrt FROM tblEvents WHERE evtid = (SELECT MAX(evtid) FROM tblEvents)"
 
         Dim app = WordStartedBy(Sub() Dialogs.Answer(AddressOf office.CreateWordMailDocument, ChooseFile(vorlage)))
         Dim doc = app.Documents(1)

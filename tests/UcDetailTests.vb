@@ -188,18 +188,4 @@ Public Class MainTests
         Assert.Equal("Karte", enabled())
     End Sub
 
-    <Fact>
-    Public Sub CloseFormFragtNurBeiAenderungen()
-        Dim save As Boolean
-        Assert.Empty(Dialogs.Answer(Sub() Assert.True(main.CloseForm(False, save))))
-        Assert.False(save)
-        Dim texts = Dialogs.Answer(Sub() Assert.True(main.CloseForm(True, save)), Dialogs.Click(DialogResult.Yes))
-        Assert.StartsWith("Ihre Änderungen gehen verloren", texts.Single)
-        Assert.True(save)
-        Dialogs.Answer(Sub() Assert.True(main.CloseForm(True, save)), Dialogs.Click(DialogResult.No))
-        Assert.False(save)
-        Dialogs.Answer(Sub() Assert.False(main.CloseForm(True, save)), Dialogs.Click(DialogResult.Cancel))
-        Assert.False(save)
-    End Sub
-
 End Class

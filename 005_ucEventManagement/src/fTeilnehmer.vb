@@ -63,6 +63,7 @@ Public Class fTeilnehmer
             Me.Close()
             Exit Sub
         End If
+        lblTitel.Text = _tblEvents.evtText
 
         Try
             ' Linq
