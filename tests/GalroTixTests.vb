@@ -209,15 +209,17 @@ Public Class GalroTixTests
         AddText(clsOffice.DocType.Veranstaltung, Key, "Ja", ja)
         AddText(clsOffice.DocType.Veranstaltung, Key, "Nein", nein)
         AddText(clsOffice.DocType.Veranstaltung, Key, "Abbrechen", abbrechen)
+        AddText(clsOffice.DocType.Veranstaltung, Key, "Ohne Datei", Path.Combine(Folder, "weg.docx"))
         Dim texts = ShowDocuments(NewOffice(clsOffice.DocType.Veranstaltung),
             Sub(f)
-                For Each titel In {"Ja", "Nein", "Abbrechen"}
+                For Each titel In {"Ohne Datei", "Ja", "Nein", "Abbrechen"}
                     SelectRow(f, titel)
                     Click(f, "BindingNavigatorDeleteItem")
                 Next
-            End Sub, Dialogs.Click(DialogResult.Yes), Dialogs.Click(DialogResult.No), Dialogs.Click(DialogResult.Cancel))
-        Assert.Equal(4, texts.Count)
-        Assert.All(texts.Skip(1), Sub(t) Assert.StartsWith("Soll sowohl der Eintrag als auch die Datei gelöscht werden?", t))
+            End Sub, Dialogs.Click(DialogResult.Yes), Dialogs.Click(DialogResult.Yes), Dialogs.Click(DialogResult.No), Dialogs.Click(DialogResult.Cancel))
+        Assert.Equal(5, texts.Count)
+        Assert.Equal("Datei existiert nicht mehr. Datensatz löschen?", texts(1))
+        Assert.All(texts.Skip(2), Sub(t) Assert.StartsWith("Soll sowohl der Eintrag als auch die Datei gelöscht werden?", t))
         Assert.Equal({"Abbrechen"}, StoredTexte(Key).Select(Function(t) t.txtTitel))
         Assert.False(IO.File.Exists(ja))
         Assert.True(IO.File.Exists(nein))

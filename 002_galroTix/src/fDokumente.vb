@@ -194,8 +194,7 @@ Public Class fDokumente
         deleteDoc = False : DeleteEntry = False
 
         If entry.txtTyp <> DocType.TextbausteinArztbrief Then
-            ' When the linked file no longer exists, no prompt is shown and both flags stay False,
-            ' so neither the entry nor a file is deleted here.
+            ' When the linked file no longer exists, only deleting the entry is offered.
             If System.IO.File.Exists(entry.txtName) Then
                 Select Case selvolio.net.tools.msg(5, "Soll sowohl der Eintrag als auch die Datei gelöscht werden?" & vbCrLf & "(Ja=beides, Nein=nur Eintrag, Abbrechen=nichts)")
                     Case MsgBoxResult.Abort
@@ -205,6 +204,10 @@ Public Class fDokumente
                     Case MsgBoxResult.Yes
                         DeleteEntry = True : deleteDoc = True
                 End Select
+            Else
+                If selvolio.net.tools.msg(6, "Datei existiert nicht mehr. Datensatz löschen?") = MsgBoxResult.Yes Then
+                    DeleteEntry = True
+                End If
             End If
         Else
             If (selvolio.net.tools.msg(8, "") = MsgBoxResult.Yes) Then
@@ -240,11 +243,11 @@ Public Class fDokumente
         Me.dgvTexte.EndEdit()
         Me.TblTexteBindingSource.EndEdit()
         Try
-            ' If SubmitChanges throws, no message is shown and the form state stays as it was.
+            ' If SubmitChanges throws, a message is shown and the form state stays as it was.
             db.SubmitChanges()
             SetFormState(FormState.Normal)
         Catch ex As Exception
-
+            selvolio.net.tools.msg(selvolio.net.tools.DialogArt.Achtung, "Speichern fehlgeschlagen:" & vbCrLf & ex.Message)
         End Try
     End Sub
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
