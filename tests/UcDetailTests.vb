@@ -107,6 +107,9 @@ Public Class UcDetailTests
         Dim texts = Dialogs.Answer(Sub() ok = detail.Delete(), Dialogs.Click(DialogResult.Yes), Dialogs.Click(DialogResult.OK))
         Assert.False(ok)
         Assert.StartsWith("Es tut uns leid", texts(1))
+        ' The failed delete is not left pending for the next save.
+        detail.db.SubmitChanges()
+        Assert.True(New DataContext(Server.ConnectionString).GetTable(Of ucEventManagement.tblanreden).Any(Function(a) a.anrid = anrede.anrid))
     End Sub
 
     <Fact>
@@ -121,6 +124,9 @@ Public Class UcDetailTests
         Assert.True(detail.IsDirty)
         Dialogs.Answer(Sub() detail.Undo(), Dialogs.Click(DialogResult.Yes))
         Assert.False(detail.IsDirty)
+        ' The control reads from the database again after Undo.
+        detail.id = p.parid
+        Assert.Equal(p.parName, detail.txtName.Text)
     End Sub
 
 End Class

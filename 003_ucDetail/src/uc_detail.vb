@@ -7,6 +7,8 @@ Partial Public Class uc_detail
 
     Private _conBuilder As Common.DbConnectionStringBuilder = New SqlClient.SqlConnectionStringBuilder()
 
+    Private _connectionString As String
+
     'The database context global for this module
     Public db As System.Data.Linq.DataContext
 
@@ -14,6 +16,7 @@ Partial Public Class uc_detail
         Set(ByVal value As String)
             ' A new context replaces the old one, so changes pending in the old one are no longer
             ' tracked here.
+            _connectionString = value
             db = New System.Data.Linq.DataContext(value)
         End Set
     End Property
@@ -34,9 +37,12 @@ Partial Public Class uc_detail
         ' An empty catalog leaves Initial Catalog unset, so the login's default database is used.
         If Catalog.Length > 0 Then
             _conBuilder.Item("Initial Catalog") = Catalog
+        Else
+            _conBuilder.Remove("Initial Catalog")
         End If
 
-        db = New System.Data.Linq.DataContext(_conBuilder.ConnectionString)
+        _connectionString = _conBuilder.ConnectionString
+        db = New System.Data.Linq.DataContext(_connectionString)
         Return marked_readonly
     End Function
 
@@ -139,9 +145,12 @@ Partial Public Class uc_detail
                 Catch ex As Exception
                     zalranexTools.msg(zalranexTools.DialogArt.Systeminformation_Ausrufezeichen, "Es tut uns leid, diese Daten werden bereits an anderer Stelle verwendet und können nicht mehr gelöscht werden.")
                     b = True
-                    ' Reloads database values only for entries collected as change conflicts; the
-                    ' delete from DeleteExisting can still be pending.
+                    ' Reloads database values for entries collected as change conflicts; pending
+                    ' deletes are then restored below.
                     db.ChangeConflicts.ResolveAll(Data.Linq.RefreshMode.OverwriteCurrentValues)
+                    For Each o As Object In db.GetChangeSet.Deletes
+                        db.GetTable(db.Mapping.GetMetaType(o.GetType()).InheritanceRoot.Type).InsertOnSubmit(o)
+                    Next
                     ret = False
                 End Try
             End If
@@ -248,6 +257,7 @@ Partial Public Class uc_detail
 
         If t_m = MsgBoxResult.Yes Then
             db.Dispose()
+            db = New System.Data.Linq.DataContext(_connectionString)
             SetBindings()
         End If
     End Sub
@@ -262,9 +272,12 @@ Partial Public Class uc_detail
 
     Public Overridable Sub Lock(ByVal value As Boolean)
         For Each c As Object In Me.Controls
-            ' Late-bound as well; every direct child must expose a locked member, which many
-            ' standard controls lack, or this throws at run time.
-            c.locked = value
+            ' Late-bound as well; direct children without a locked member, which many
+            ' standard controls lack, are skipped.
+            Try
+                c.locked = value
+            Catch ex As MissingMemberException
+            End Try
         Next
     End Sub
 
