@@ -38,8 +38,8 @@ Public Class zalranexTools
                 Dim aenderungsanfrage As String = Meldung
                 If String.IsNullOrEmpty(aenderungsanfrage) Then
                     aenderungsanfrage = "Ihre Änderungen gehen verloren, wenn Sie sie jetzt nicht speichern. Sollen die Daten jetzt gesichert werden?"
-                    antwort = (MsgBox(aenderungsanfrage, MsgBoxStyle.YesNoCancel, AppTitel & " - Änderungsbestätigung"))
                 End If
+                antwort = (MsgBox(aenderungsanfrage, MsgBoxStyle.YesNoCancel, AppTitel & " - Änderungsbestätigung"))
             Case DialogArt.Systeminformation_Ausrufezeichen
                 MsgBox(Meldung, MsgBoxStyle.Exclamation, AppTitel & " - Warnung")
             Case DialogArt.Systeminformation_Kritisch
