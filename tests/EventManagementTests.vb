@@ -334,6 +334,11 @@ Public Class EventManagementTests
         Dim evt = NewEvent()
         AddParticipant(evt, NewPerson("Gast"))
         Dim f = Open(evt)
+        Dim cell = Find(Of DataGridView)(f, "dgvEventsPersons").Rows(0).Cells("dgv_evpBemerkung")
+        Dim vorher = cell.Value
+        ' Cancelled without an edit: the note stays as it was.
+        Dialogs.Answer(Sub() ClickNote(f), Sub(n) n.BeginInvoke(Sub() Dialogs.AllControls(n).OfType(Of Button).Single(Function(x) x.Text = "Abbrechen").PerformClick()))
+        Assert.Equal(vorher, cell.Value)
         Dim texts = Dialogs.Answer(Sub() ClickNote(f), Notiz("bringt Kuchen mit", "Übernehmen"))
         Assert.Equal({"Notizen zu " & Name("Gast") & ", Vorname für " & f.Text}, texts)
         Assert.Equal("bringt Kuchen mit", Find(Of DataGridView)(f, "dgvEventsPersons").Rows(0).Cells("dgv_evpBemerkung").Value)

@@ -15,21 +15,21 @@ Public Class fNotiz
         Dim _Border As Integer = 3
         Dim _maxWidth As Integer = Math.Max(okBtn.Width, CancelBtn.Width)
 
+        Dim _extraWidth As Integer = ExtraBtn.Width
         'wenn das erste mal kein ExtraBtn => breite verschwinden lassen
         If ExtraBtn.Visible = False Then
-            ' A hidden extra button is shrunk to its minimum width so it never widens OK and
+            ' A hidden extra button counts with its minimum width so it never widens OK and
             ' Cancel.
-            ExtraBtn.Text = "."
-            ExtraBtn.Width = ExtraBtn.MinimumSize.Width
+            _extraWidth = ExtraBtn.MinimumSize.Width
         End If
 
         'falls ExtraButton breiter ist => Modul.Breite ausgleichen
-        If _maxWidth > ExtraBtn.Width Then
+        If _maxWidth > _extraWidth Then
             okBtn.Width = _maxWidth
             CancelBtn.Width = _maxWidth
         Else
-            okBtn.Width = ExtraBtn.Width
-            CancelBtn.Width = ExtraBtn.Width
+            okBtn.Width = _extraWidth
+            CancelBtn.Width = _extraWidth
         End If
 
         Try
@@ -71,7 +71,7 @@ Public Class fNotiz
 
     Private Sub CancelBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelBtn.Click
         ' Unchanged text shows no prompt. In a modal dialog the button's DialogResult still closes
-        ' it, and Cancel keeps its previous value.
+        ' it, and Cancel is set to True.
         If tbNotiz.Modified = True Then
             Select Case tools.msg(tools.DialogArt.YesNo, "Sollen die Änderungen am Text wirklich verworfen werden?")
                 Case MsgBoxResult.Cancel
@@ -84,6 +84,8 @@ Public Class fNotiz
                     Cancel = False
                     Me.Close()
             End Select
+        Else
+            Cancel = True
         End If
     End Sub
 
