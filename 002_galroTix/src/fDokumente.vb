@@ -171,7 +171,7 @@ Public Class fDokumente
                     RaiseEvent LinkKlicked(val)
                     Me.Cursor = Cursors.Default
                 Else
-                    If selvolio.net.tools.msg(6, "Datei existiert nicht mehr. Datensatz löschen?") = MsgBoxResult.Yes Then
+                    If selvolio.net.tools.msg(selvolio.net.tools.DialogArt.Nachfrage_Ja_Nein, "Datei existiert nicht mehr. Datensatz löschen?") = MsgBoxResult.Yes Then
                         Me.dgvTexte.Rows(e.RowIndex).Selected = True
                         Dim entry As tblTexte = DirectCast(Me.TblTexteBindingSource.Current, tblTexte)
                         db.tblTexte.DeleteOnSubmit(entry)
@@ -196,7 +196,7 @@ Public Class fDokumente
         If entry.txtTyp <> DocType.TextbausteinArztbrief Then
             ' When the linked file no longer exists, only deleting the entry is offered.
             If System.IO.File.Exists(entry.txtName) Then
-                Select Case selvolio.net.tools.msg(5, "Soll sowohl der Eintrag als auch die Datei gelöscht werden?" & vbCrLf & "(Ja=beides, Nein=nur Eintrag, Abbrechen=nichts)")
+                Select Case selvolio.net.tools.msg(selvolio.net.tools.DialogArt.Nachfrage_Ja_Nein_Abbruch, "Soll sowohl der Eintrag als auch die Datei gelöscht werden?" & vbCrLf & "(Ja=beides, Nein=nur Eintrag, Abbrechen=nichts)")
                     Case MsgBoxResult.Abort
                         'nichts
                     Case MsgBoxResult.No
@@ -205,12 +205,12 @@ Public Class fDokumente
                         DeleteEntry = True : deleteDoc = True
                 End Select
             Else
-                If selvolio.net.tools.msg(6, "Datei existiert nicht mehr. Datensatz löschen?") = MsgBoxResult.Yes Then
+                If selvolio.net.tools.msg(selvolio.net.tools.DialogArt.Nachfrage_Ja_Nein, "Datei existiert nicht mehr. Datensatz löschen?") = MsgBoxResult.Yes Then
                     DeleteEntry = True
                 End If
             End If
         Else
-            If (selvolio.net.tools.msg(8, "") = MsgBoxResult.Yes) Then
+            If (selvolio.net.tools.msg(selvolio.net.tools.DialogArt.Loeschanfrage, "") = MsgBoxResult.Yes) Then
                 DeleteEntry = True
             End If
         End If
@@ -221,7 +221,7 @@ Public Class fDokumente
             Catch ex As Exception
                 ' If the file cannot be removed, the row is still deleted unless the user answers
                 ' No.
-                If (selvolio.net.tools.msg(6, "Datei " & vbCrLf & entry.txtName & vbCrLf & "konnte nicht gelöcht werden." & vbCrLf & "Grund:" & vbCrLf & ex.Message & vbCrLf & "Datensatz trotzdem löschen?") = MsgBoxResult.No) Then
+                If (selvolio.net.tools.msg(selvolio.net.tools.DialogArt.Nachfrage_Ja_Nein, "Datei " & vbCrLf & entry.txtName & vbCrLf & "konnte nicht gelöcht werden." & vbCrLf & "Grund:" & vbCrLf & ex.Message & vbCrLf & "Datensatz trotzdem löschen?") = MsgBoxResult.No) Then
                     DeleteEntry = False
                 End If
             End Try
