@@ -270,7 +270,8 @@ Public Class GalroTixTests
             cmd.ExecuteNonQuery()
         End Using
         Dim office = NewOffice(clsOffice.DocType.Veranstaltung)
-        office.SQL = "SELECT evtText, evtDate, evtOrt FROM tblEvents WHERE evtid = (SELECT MAX(evtid) FROM tblEvents)"
+        ' The event has no participants, so evpZugesagtAm is an empty date column.
+        office.SQL = "SELECT e.evtText, p.evpZugesagtAm, e.evtDate, e.evtOrt FROM tblEvents e LEFT JOIN tblEventsPersons p ON p.evp_evtid = e.evtid WHERE e.evtid = (SELECT MAX(evtid) FROM tblEvents)"
 
         Dim app = WordStartedBy(Sub() Dialogs.Answer(AddressOf office.CreateWordMailDocument, ChooseFile(vorlage)))
         Dim doc = app.Documents(1)
@@ -279,8 +280,8 @@ Public Class GalroTixTests
         Assert.Equal("Tabelle1", doc.MailMerge.Connection)
         Assert.True(app.Visible)
         Dim rows = DataSource(doc)
-        Assert.Equal({"evtText", "evtDate", "evtDate_Formatiert", "evtDate_Kurz", "evtDate_Nur_Uhrzeit", "evtOrt"}, rows(0))
-        Assert.Equal({"Sommerfest " & Key, termin.ToString, termin.ToLongDateString, termin.ToShortDateString, termin.ToShortTimeString, ""}, rows(1))
+        Assert.Equal({"evtText", "evpZugesagtAm", "evpZugesagtAm_Formatiert", "evpZugesagtAm_Kurz", "evpZugesagtAm_Nur_Uhrzeit", "evtDate", "evtDate_Formatiert", "evtDate_Kurz", "evtDate_Nur_Uhrzeit", "evtOrt"}, rows(0))
+        Assert.Equal({"Sommerfest " & Key, "", "", "", "", termin.ToString, termin.ToLongDateString, termin.ToShortDateString, termin.ToShortTimeString, ""}, rows(1))
 
         Dim leer = BlankLetter(NewOffice(clsOffice.DocType.Veranstaltung)).Documents(1)
         Assert.StartsWith("Dokument", leer.FullName)
@@ -371,7 +372,7 @@ Public Class GalroTixTests
         Dim vorlage = NewFile("Arztbrief.dotx", "Sehr geehrte Kollegen")
         SetParameter("ARZTBRIEFVORLAGENPFAD", vorlage)
         Dim geboren = #3/14/1950#
-        Dim patient = {New With {.Name = "Muster", .Geburtsdatum = geboren, .Zimmer = 12}}.ToList
+        Dim patient = {New With {.Name = "Muster", .Geburtsdatum = geboren, .Zimmer = 12}, New With {.Name = "Beispiel", .Geburtsdatum = #7/1/1960#, .Zimmer = 14}}.ToList
         Dim office As New clsOffice
         Dim app = WordStartedBy(Sub() office.CreateArztBrief("tester", office.connectionString, patient, Folder))
         Dim doc = app.Documents(1)
@@ -379,9 +380,11 @@ Public Class GalroTixTests
         Assert.Equal(Word.WdMailMergeMainDocType.wdFormLetters, doc.MailMerge.MainDocumentType)
         Assert.Equal(Folder, app.Options.DefaultFilePath(Word.WdDefaultFilePath.wdDocumentsPath))
         Dim rows = DataSource(doc)
-        Assert.Equal(2, rows.Count)
+        Assert.Equal(3, rows.Count)
         Dim felder = rows(0).Zip(rows(1), Function(n, v) n & "=" & v)
         Assert.Equal({"Geburtsdatum=" & geboren.ToShortDateString, "Name=Muster", "Zimmer=12"}, felder.OrderBy(Function(x) x))
+        felder = rows(0).Zip(rows(2), Function(n, v) n & "=" & v)
+        Assert.Equal({"Geburtsdatum=" & #7/1/1960#.ToShortDateString, "Name=Beispiel", "Zimmer=14"}, felder.OrderBy(Function(x) x))
     End Sub
 
     <Fact>

@@ -562,6 +562,10 @@ Public Class clsOffice
                             If rdr.IsDBNull(i2) Then
                                 ' kein value hineinschreiben 
                                 ' weil da ja nix ist 
+                                ' An empty date column still takes its three extra cells.
+                                If rdr.GetFieldType(i2).Name = "DateTime" Then
+                                    ColCount += 3
+                                End If
                             Else
 
                                 ' Only the types listed here are written, so a column of any other
@@ -645,7 +649,7 @@ Public Class clsOffice
                                             .Cells(rectNr + 1, j + i) = k.GetValue(Coll, Nothing)
                                         End If
                                     Else
-                                        If k.GetValue(Coll, Nothing) Is Nothing Then
+                                        If Not k.GetValue(Coll, Nothing) Is Nothing Then
                                             .Cells(rectNr, j + i) = k.GetValue(Coll, Nothing)
                                         End If
 
@@ -653,11 +657,11 @@ Public Class clsOffice
                                     ' ToShortDateString is called late-bound on every property.
                                     ' For a property that is not a date, or is Nothing, it throws
                                     ' and the per-property Catch skips it. So with JustDate set,
-                                    ' only date properties get their row-2 cell replaced by the
+                                    ' only date properties get their value cell replaced by the
                                     ' short date.
                                     If JustDate Then
 
-                                        .Cells(rectNr + 1, j + i) = k.GetValue(Coll, Nothing).ToShortDateString
+                                        .Cells(If(rectNr = 1, rectNr + 1, rectNr), j + i) = k.GetValue(Coll, Nothing).ToShortDateString
                                     Else
                                         Dim dType As String = k.PropertyType.Name
                                         ' Hier lange sayu Version, kurz und Zeit ausgeben
@@ -675,7 +679,7 @@ Public Class clsOffice
                                                     End If
                                                 Else
                                                     If Not k.GetValue(Coll, Nothing) Is Nothing Then
-                                                        .Cells(rectNr + 1, (j + i)) = k.GetValue(Coll, Nothing).ToLongDateString
+                                                        .Cells(rectNr, (j + i)) = k.GetValue(Coll, Nothing).ToLongDateString
                                                     End If
 
                                                 End If
@@ -689,7 +693,7 @@ Public Class clsOffice
                                                     End If
                                                 Else
                                                     If Not k.GetValue(Coll, Nothing) Is Nothing Then
-                                                        .Cells(rectNr + 1, (j + i)) = k.GetValue(Coll, Nothing).ToShortDateString
+                                                        .Cells(rectNr, (j + i)) = k.GetValue(Coll, Nothing).ToShortDateString
                                                     End If
 
                                                 End If
@@ -702,7 +706,7 @@ Public Class clsOffice
                                                     End If
                                                 Else
                                                     If Not k.GetValue(Coll, Nothing) Is Nothing Then
-                                                        .Cells(rectNr + 1, (j + i)) = k.GetValue(Coll, Nothing).ToShortTimeString
+                                                        .Cells(rectNr, (j + i)) = k.GetValue(Coll, Nothing).ToShortTimeString
                                                     End If
 
                                                 End If
