@@ -377,6 +377,34 @@ Public Class EventManagementTests
     End Sub
 
     <Fact>
+    Public Sub SchliessenMitJaBleibtOffenWennDasSpeichernScheitert()
+        Dim evt = NewEvent()
+        AddParticipant(evt, NewPerson("Gast"))
+        Dim f = Open(evt)
+        ' Longer than the 2000 characters of evpBemerkung, so SubmitChanges fails.
+        Dialogs.Answer(Sub() ClickNote(f), Notiz(New String("x"c, 2001), "Übernehmen"))
+        Dim texts = Dialogs.Answer(Sub() Find(Of ToolStrip)(f, "BNPersonenEvents").Items("tbEnd").PerformClick(), Dialogs.Click(DialogResult.Yes), Dialogs.Click(DialogResult.OK))
+        Assert.Equal(2, texts.Count)
+        Assert.False(f.IsDisposed)
+        Assert.True(f.IsDirty)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub DieEntfTasteLoeschtDieZeileDesGridsUndNichtDieAktuelle()
+        Dim evt = NewEvent()
+        AddParticipant(evt, NewPerson("Adler"))
+        AddParticipant(evt, NewPerson("Zander"))
+        Dim f = Open(evt)
+        Dim grid = Find(Of DataGridView)(f, "dgvEventsPersons")
+        ' The grid asks its UserDeletingRow handlers about the second row while the first is current.
+        Dim raise = GetType(DataGridView).GetMethod("OnUserDeletingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dialogs.Answer(Sub() raise.Invoke(grid, {New DataGridViewRowCancelEventArgs(grid.Rows(1))}), Dialogs.Click(DialogResult.Yes))
+        Assert.Equal({Name("Adler") & ", Vorname"}, Names(f))
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub TableAdapterGibtDieEingefuegteVeranstaltungZurueck()
         Dim evt = NewEvent(#6/1/2026#)
         Assert.Equal(#6/1/2026#, evt.evtDate)

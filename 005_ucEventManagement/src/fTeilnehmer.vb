@@ -48,10 +48,11 @@ Public Class fTeilnehmer
     Private Sub fTeilnehmer_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim saveData As Boolean
         ' The form stays open when CloseForm returns False. Changes are saved only when saveData
-        ' comes back set.
+        ' comes back set, and a failed save leaves them pending and the form open.
         e.Cancel = Not CloseForm(IsDirty, saveData)
         If saveData Then
             Save()
+            e.Cancel = IsDirty()
         End If
     End Sub
 
@@ -1004,9 +1005,10 @@ Public Class fTeilnehmer
 
     Private Sub dgvEventsPersons_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvEventsPersons.UserDeletingRow
         ' The grid's own row removal is cancelled so that Delete Key goes through the confirmation
-        ' and DeleteOnSubmit as well. Without this the row would vanish from the grid while the
-        ' database row stays.
+        ' and DeleteOnSubmit as well, for the row the grid is deleting. Without this the row would
+        ' vanish from the grid while the database row stays.
         e.Cancel = True
+        TblEventsPersonsBindingSource.Position = e.Row.Index
         Delete()
     End Sub
 
